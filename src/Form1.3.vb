@@ -17,7 +17,7 @@ Partial Public Class Form1
         Utilities.ShowDialog(Me)
 
         ' Any value other than "F" shows Celsius labels.
-        If frmUtilities.myString = "F" Then
+        If My.Settings.TempUnits = "F" Then
             Me.Label17.Text = "F"
             Me.Label27.Text = "F"
             Me.Label61.Text = "F"
@@ -119,7 +119,7 @@ Partial Public Class Form1
             TurnMistOn2()
         End If
         'turn on ch3 mist?
-        If My.Settings.MistMode3 = "Cycle" AndAlso rMistModeCycle3.Checked Then
+        If My.Settings.Ch3Active AndAlso My.Settings.MistMode3 = "Cycle" Then
             MistCountDown3 = 0
             MistOn3 = True
             TurnMistOn3()
@@ -147,8 +147,7 @@ Partial Public Class Form1
             If rMistModeCycle1.Checked Then
                 If MistOn1 Then
                     ' The counter restarts at 0 and the switch happens on the tick that finds it
-                    ' at the limit. With tMistON1 = 2, mist stays on for 121 ticks. Only channel 1
-                    ' cycles in this handler.
+                    ' at the limit. With tMistON1 = 2, mist stays on for 121 ticks.
                     If MistCountDown1 >= CDbl(tMistON1.Text) * 60 Then
                         MistOn1 = False
                         MistCountDown1 = 0
@@ -163,6 +162,48 @@ Partial Public Class Form1
                         TurnMistOn1()
                     Else
                         MistCountDown1 += 1
+                    End If
+                End If
+            End If
+
+            'turn on and off ch2 mist?
+            If My.Settings.Ch2Active AndAlso rMistModeCycle2.Checked Then
+                If MistOn2 Then
+                    If MistCountDown2 >= CDbl(tMistON2.Text) * 60 Then
+                        MistOn2 = False
+                        MistCountDown2 = 0
+                        TurnMistOff2()
+                    Else
+                        MistCountDown2 += 1
+                    End If
+                Else
+                    If MistCountDown2 >= CDbl(tMistOFF2.Text) * 60 Then
+                        MistOn2 = True
+                        MistCountDown2 = 0
+                        TurnMistOn2()
+                    Else
+                        MistCountDown2 += 1
+                    End If
+                End If
+            End If
+
+            'turn on and off ch3 mist?
+            If My.Settings.Ch3Active AndAlso rMistModeCycle3.Checked Then
+                If MistOn3 Then
+                    If MistCountDown3 >= CDbl(tMistON3.Text) * 60 Then
+                        MistOn3 = False
+                        MistCountDown3 = 0
+                        TurnMistOff3()
+                    Else
+                        MistCountDown3 += 1
+                    End If
+                Else
+                    If MistCountDown3 >= CDbl(tMistOFF3.Text) * 60 Then
+                        MistOn3 = True
+                        MistCountDown3 = 0
+                        TurnMistOn3()
+                    Else
+                        MistCountDown3 += 1
                     End If
                 End If
             End If

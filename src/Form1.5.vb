@@ -71,7 +71,7 @@ Partial Public Class Form1
             lblCurrentTemp3.Text = Decimal.Round(reading3bu, 1).ToString
             lblCurrentHumidity3.Text = Decimal.Round(reading3bu_Low_Setpoint, 1).ToString
             LabelBU3.Visible = True
-            LabelMessage1.Text = "Backup sensor will revert when recording is stopped or program is closed."
+            tMessage3.Text = "Backup sensor will revert when recording is stopped or program is closed."
 
             ' Temperatures between the bands leave the relays as they are. With Lower Heat 70 and
             ' Upper Cool 78 the cooler goes on at 78 or more and the heater at 70 or less. From 77
@@ -661,11 +661,11 @@ Partial Public Class Form1
             Dim d2 As Decimal = CDec(tLowerHeat1.Text)
             If d2 >= d - 3 Then
                 MessageBox.Show("Temp. Low Setpoint must be at least 3 degrees below High Setpoint")
-                tUpperCool1.Text = "71"
+                tLowerHeat1.Text = "71"
             End If
         Else
             MessageBox.Show("Temp. Low Setpoint must be numeric.")
-            tUpperCool1.Text = "71"
+            tLowerHeat1.Text = "71"
         End If
 
     End Sub

@@ -122,6 +122,38 @@ Partial Public Class Form1
         If IsNumeric(tLowerMist1.Text) Then My.Settings.HsetpointLOW1 = CDec(tLowerMist1.Text)
     End Sub
 
+    Private Sub tUpperCool2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tUpperCool2.TextChanged
+        If IsNumeric(tUpperCool2.Text) Then My.Settings.TsetpointHIGH2 = CDec(tUpperCool2.Text)
+    End Sub
+
+    Private Sub tLowerHeat2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tLowerHeat2.TextChanged
+        If IsNumeric(tLowerHeat2.Text) Then My.Settings.TsetpointLOW2 = CDec(tLowerHeat2.Text)
+    End Sub
+
+    Private Sub tUpperMist2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tUpperMist2.TextChanged
+        If IsNumeric(tUpperMist2.Text) Then My.Settings.HsetpointHIGH2 = CDec(tUpperMist2.Text)
+    End Sub
+
+    Private Sub tLowerMist2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tLowerMist2.TextChanged
+        If IsNumeric(tLowerMist2.Text) Then My.Settings.HsetpointLOW2 = CDec(tLowerMist2.Text)
+    End Sub
+
+    Private Sub tUpperCool3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tUpperCool3.TextChanged
+        If IsNumeric(tUpperCool3.Text) Then My.Settings.TsetpointHIGH3 = CDec(tUpperCool3.Text)
+    End Sub
+
+    Private Sub tLowerHeat3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tLowerHeat3.TextChanged
+        If IsNumeric(tLowerHeat3.Text) Then My.Settings.TsetpointLOW3 = CDec(tLowerHeat3.Text)
+    End Sub
+
+    Private Sub tUpperMist3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tUpperMist3.TextChanged
+        If IsNumeric(tUpperMist3.Text) Then My.Settings.HsetpointHIGH3 = CDec(tUpperMist3.Text)
+    End Sub
+
+    Private Sub tLowerMist3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tLowerMist3.TextChanged
+        If IsNumeric(tLowerMist3.Text) Then My.Settings.HsetpointLOW3 = CDec(tLowerMist3.Text)
+    End Sub
+
     Private Sub tFreq_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tFreq.KeyPress
         ' Chr(Keys.Back) is the backspace character (8). Digits, backspace and period get through;
         ' any other key is dropped.

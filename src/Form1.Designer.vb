@@ -2453,7 +2453,6 @@ Partial Class Form1
         'rad1Channel
         '
         Me.rad1Channel.AutoSize = True
-        Me.rad1Channel.Checked = True
         Me.rad1Channel.Location = New System.Drawing.Point(13, 6)
         Me.rad1Channel.Name = "rad1Channel"
         Me.rad1Channel.Size = New System.Drawing.Size(73, 17)
