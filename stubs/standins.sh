@@ -37,6 +37,7 @@ serial_config() {
   for f in /etc/mono/*; do ln -sfn "$f" "$cfg/mono/"; done
   system=$(find /usr/lib/mono/gac/System -name System.dll | head -n 1)
   {
+    echo '<!-- Made by stubs/standins.sh for the relay controller stand-in: see there. -->'
     echo '<configuration><dllmap dll="MonoPosixHelper">'
     monodis --implmap "$system" | sed -n 's/.*(\([a-z_A-Z]*\) MonoPosixHelper).*/\1/p' | grep -vx set_signal |
       sed 's/.*/  <dllentry dll="libMonoPosixHelper.so" name="&" target="&"\/>/'

@@ -30,7 +30,6 @@ Public Class StartTests
         FreshSettings()
         Settings.Save()
         ClearRelays()
-        Dim during As String = ""
         RunProgram(
             Sub(form)
                 form.tUpperCool1.Text = "82"
@@ -40,6 +39,7 @@ Public Class StartTests
             End Sub)
         Assert.Equal("F1 F2 F3", Relay(7))
         Assert.Equal("F1 F2 F3", Relay(8))
+        Assert.Equal("F1 F2 F3", Relay(9))
         Settings.Reload()
         Assert.Equal(82D, Settings.TsetpointHIGH1)
         Assert.Equal(4, Settings.MistONv1)
