@@ -194,7 +194,7 @@ Partial Public Class Form1
                 Label61.Text = "F"
 
                 Label3.Text = "F"
-                Label4.Text = "F"
+                Label14.Text = "F"
                 Label41.Text = "F"
 
                 Label20.Text = "F"
@@ -206,7 +206,7 @@ Partial Public Class Form1
                 Label61.Text = "C"
 
                 Label3.Text = "C"
-                Label4.Text = "C"
+                Label14.Text = "C"
                 Label41.Text = "C"
 
                 Label20.Text = "C"

@@ -58,7 +58,7 @@ Public Class UtilitiesTests
         Assert.Equal({"localhost", "localhost", "5432", "SQLServer", "C"}, {Settings.EmailServer, Settings.REMOTE_DataSource, Settings.REMOTE_Port, Settings.REMOTE_DatabaseType, Settings.TempUnits})
         Assert.True(Settings.EmailActive And Settings.REMOTE_ON)
         Assert.Equal(4, Settings.REMOTE_Room1)
-        Assert.Equal({"C", "C", "C"}, {form.Label17.Text, form.Label3.Text, form.Label60.Text})
+        Assert.Equal({"C", "C", "C", "C", "Temp. Control Range"}, {form.Label17.Text, form.Label3.Text, form.Label14.Text, form.Label60.Text, form.Label4.Text})
         Settings.Reload()
         Assert.Equal("C", Settings.TempUnits)
     End Sub
