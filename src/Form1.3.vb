@@ -136,6 +136,30 @@ Partial Public Class Form1
         Me.bStop.Enabled = True
     End Sub 'END bStart
 
+    ''' <summary>
+    ''' One tick of a room's mist cycle. The counter restarts at 0 and the switch happens on the tick
+    ''' that finds it at the limit. With an ON time of 2, mist stays on for 121 ticks.
+    ''' </summary>
+    Private Sub CycleMist(ByRef mistOn As Boolean, ByRef mistCountDown As Integer, ByVal onMinutes As TextBox, ByVal offMinutes As TextBox, ByVal turnOn As Action, ByVal turnOff As Action)
+        If mistOn Then
+            If mistCountDown >= CDbl(onMinutes.Text) * 60 Then
+                mistOn = False
+                mistCountDown = 0
+                turnOff()
+            Else
+                mistCountDown += 1
+            End If
+        Else
+            If mistCountDown >= CDbl(offMinutes.Text) * 60 Then
+                mistOn = True
+                mistCountDown = 0
+                turnOn()
+            Else
+                mistCountDown += 1
+            End If
+        End If
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Dim minutes As Integer
@@ -144,69 +168,11 @@ Partial Public Class Form1
         Try
 
             'turn on and off ch1 mist?
-            If rMistModeCycle1.Checked Then
-                If MistOn1 Then
-                    ' The counter restarts at 0 and the switch happens on the tick that finds it
-                    ' at the limit. With tMistON1 = 2, mist stays on for 121 ticks.
-                    If MistCountDown1 >= CDbl(tMistON1.Text) * 60 Then
-                        MistOn1 = False
-                        MistCountDown1 = 0
-                        TurnMistOff1()
-                    Else
-                        MistCountDown1 += 1
-                    End If
-                Else
-                    If MistCountDown1 >= CDbl(tMistOFF1.Text) * 60 Then
-                        MistOn1 = True
-                        MistCountDown1 = 0
-                        TurnMistOn1()
-                    Else
-                        MistCountDown1 += 1
-                    End If
-                End If
-            End If
-
+            If rMistModeCycle1.Checked Then CycleMist(MistOn1, MistCountDown1, tMistON1, tMistOFF1, AddressOf TurnMistOn1, AddressOf TurnMistOff1)
             'turn on and off ch2 mist?
-            If My.Settings.Ch2Active AndAlso rMistModeCycle2.Checked Then
-                If MistOn2 Then
-                    If MistCountDown2 >= CDbl(tMistON2.Text) * 60 Then
-                        MistOn2 = False
-                        MistCountDown2 = 0
-                        TurnMistOff2()
-                    Else
-                        MistCountDown2 += 1
-                    End If
-                Else
-                    If MistCountDown2 >= CDbl(tMistOFF2.Text) * 60 Then
-                        MistOn2 = True
-                        MistCountDown2 = 0
-                        TurnMistOn2()
-                    Else
-                        MistCountDown2 += 1
-                    End If
-                End If
-            End If
-
+            If My.Settings.Ch2Active AndAlso rMistModeCycle2.Checked Then CycleMist(MistOn2, MistCountDown2, tMistON2, tMistOFF2, AddressOf TurnMistOn2, AddressOf TurnMistOff2)
             'turn on and off ch3 mist?
-            If My.Settings.Ch3Active AndAlso rMistModeCycle3.Checked Then
-                If MistOn3 Then
-                    If MistCountDown3 >= CDbl(tMistON3.Text) * 60 Then
-                        MistOn3 = False
-                        MistCountDown3 = 0
-                        TurnMistOff3()
-                    Else
-                        MistCountDown3 += 1
-                    End If
-                Else
-                    If MistCountDown3 >= CDbl(tMistOFF3.Text) * 60 Then
-                        MistOn3 = True
-                        MistCountDown3 = 0
-                        TurnMistOn3()
-                    Else
-                        MistCountDown3 += 1
-                    End If
-                End If
-            End If
+            If My.Settings.Ch3Active AndAlso rMistModeCycle3.Checked Then CycleMist(MistOn3, MistCountDown3, tMistON3, tMistOFF3, AddressOf TurnMistOn3, AddressOf TurnMistOff3)
 
             'ready to take a reading?
             If countDown = 0 Then
