@@ -49,18 +49,23 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>Runs a private handler of a form, as its control or timer does.</summary>
-    Friend Sub Raise(ByVal target As Object, ByVal handler As String)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    Friend Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, If(e, EventArgs.Empty)})
     End Sub
+
+    ''' <summary>What a stand-in has written to its log in the stand-ins' folder since the last call.</summary>
+    Friend Function TakeLog(ByVal name As String) As String
+        Dim log As String = Path.Combine(StandIns, name)
+        If Not File.Exists(log) Then Return ""
+        Dim text As String = File.ReadAllText(log)
+        File.WriteAllText(log, "")
+        Return text
+    End Function
 
     ''' <summary>What the relay controller stand-in on /dev/ttyUSBn has received since the last call.</summary>
     Friend Function Relay(ByVal n As Integer) As String
         Threading.Thread.Sleep(200)
-        Dim log As String = Path.Combine(StandIns, "ttyUSB" & n & ".log")
-        If Not File.Exists(log) Then Return ""
-        Dim text As String = File.ReadAllText(log)
-        File.WriteAllText(log, "")
-        Return text.Replace(vbCrLf, " ").Replace(vbCr, " ").Trim()
+        Return TakeLog("ttyUSB" & n & ".log").Replace(vbCrLf, " ").Replace(vbCr, " ").Trim()
     End Function
 
     ''' <summary>Clears what the relay stand-ins have received.</summary>
@@ -121,17 +126,11 @@ Friend Module TestSupport
             ClickButton(c, caption)
         Next
     End Sub
-End Module
 
-Friend Module MoreSupport
     ''' <summary>The messages that the SMTP stand-in has printed since the last call.</summary>
     Friend Function Mails() As String
         Threading.Thread.Sleep(300)
-        Dim log As String = Path.Combine(StandIns, "smtp.log")
-        If Not File.Exists(log) Then Return ""
-        Dim text As String = File.ReadAllText(log)
-        File.WriteAllText(log, "")
-        Return text
+        Return TakeLog("smtp.log")
     End Function
 
     ''' <summary>Mail settings that point at the SMTP stand-in.</summary>
@@ -147,7 +146,7 @@ Friend Module MoreSupport
     ''' <summary>Types one key into a box through its KeyPress handler; True when it was swallowed.</summary>
     Friend Function KeySwallowed(ByVal target As Object, ByVal handler As String, ByVal key As Char) As Boolean
         Dim e As New KeyPressEventArgs(key)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, e})
+        Raise(target, handler, e)
         Return e.Handled
     End Function
 
