@@ -11,12 +11,16 @@ Partial Public Class Form1
 #Region "Startup"
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' An exception in any step lands in the empty Catch and skips all the steps after it
-        ' without notice. This includes resuming recording.
+        ' An exception in any step lands in the Catch, which shows it, and skips all the steps
+        ' after it. This includes resuming recording.
         Try
             ' The scan runs first. It refills ListSensors and sets the USB_Port settings from the
-            ' sensors found now.
-            Scan_Ports_Adapters_Sensors()
+            ' sensors found now. A scan that fails is shown, and the start goes on without it.
+            Try
+                Scan_Ports_Adapters_Sensors()
+            Catch ex As Exception
+                LabelMessage1.Text = ex.Message
+            End Try
 
             'Grab sensor IDs and setpoint values from settings and fill in their associated boxes
             lblFile.Text = My.Settings.Filepath
@@ -216,6 +220,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
+            LabelMessage1.Text = ex.Message
         End Try
     End Sub
     'For checking and filling the sensor list box

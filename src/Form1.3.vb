@@ -64,7 +64,7 @@ Partial Public Class Form1
     Private Sub bAppendFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bAppendFile.Click
         Try
             Me.OpenFileDialog1.Filter = "Text (*.txt)|*.txt|Doc (*.doc)|*.doc|Comma delimited (*.csv)|*.csv|Excel (*.xls)|*.xls|All files (*.*)|*.*"
-            Me.OpenFileDialog1.ShowDialog()
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             'open the text file here
             Dim objReader As StreamReader = New StreamReader(Me.OpenFileDialog1.FileName)
 
@@ -293,6 +293,7 @@ Partial Public Class Form1
         ' The flag is cleared on every reading, so the primary sensor is tried again each time.
         ' The flag only marks the latest reading that fell back.
         My.Settings.BackupSensor1Activated = False
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
         Try
 
@@ -337,6 +338,7 @@ Partial Public Class Form1
 
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
             lblCurrentTemp1.Text = Decimal.Round(decCurrentTemp, 1).ToString
             lblCurrentHumidity1.Text = Decimal.Round(decCurrentHumi, 1).ToString
 
@@ -395,10 +397,10 @@ Partial Public Class Form1
                     ' above 85.
                     If decCurrentTemp > decUpperCool + 5 Then
                         outOfRange = True
-                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Lower Setpoint is " & tLowerHeat1.Text & " degrees. "
+                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Upper Setpoint is " & tUpperCool1.Text & " degrees. "
                     ElseIf decCurrentTemp < decLowerTemp - 5 Then
                         outOfRange = True
-                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Upper Setpoint is " & tUpperCool1.Text & " degrees. "
+                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Lower Setpoint is " & tLowerHeat1.Text & " degrees. "
                     End If
 
                     'humidity
@@ -416,8 +418,15 @@ Partial Public Class Form1
 
             Return ""
         Catch ex As Exception
+            ' A failure after the read, such as a setpoint box that is not a number, is no sensor
+            ' failure: the reading stands and no relay is switched on this pass.
+            If sensorRead Then
+                tMessage1.Text = "2a2 " & ex.Message
+                Return ""
+            End If
             ' The port is released here so that the backup read, which may use the same adapter,
             ' can open it again.
+            adapter.endExclusive()
             adapter.freePort()
             If My.Settings.SensorID1BU <> "" Then
 
@@ -455,6 +464,7 @@ Partial Public Class Form1
     End Function
 
     Private Function getReading1_BU(ByVal querySensor As String, ByVal queryPort As String)
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
         Try
             Dim decCurrentTemp As Decimal
@@ -491,6 +501,7 @@ Partial Public Class Form1
 
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
             lblCurrentTemp1.Text = Decimal.Round(decCurrentTemp, 1).ToString
             lblCurrentHumidity1.Text = Decimal.Round(decCurrentHumi, 1).ToString
             LabelBU1.Visible = True
@@ -543,10 +554,10 @@ Partial Public Class Form1
 
                     If decCurrentTemp > decUpperCool + 5 Then
                         outOfRange = True
-                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Lower Setpoint is " & tLowerHeat1.Text & " degrees. "
+                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Upper Setpoint is " & tUpperCool1.Text & " degrees. "
                     ElseIf decCurrentTemp < decLowerTemp - 5 Then
                         outOfRange = True
-                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Upper Setpoint is " & tUpperCool1.Text & " degrees. "
+                        outOfRangeText = "Moist Room Channel 1 temperature is at " & decCurrentTemp.ToString & " degrees (Lower Setpoint is " & tLowerHeat1.Text & " degrees. "
                     End If
 
                     'humidity
@@ -564,6 +575,11 @@ Partial Public Class Form1
 
             Return ""
         Catch ex As Exception
+            If sensorRead Then
+                tMessage1.Text = "2a2b " & ex.Message
+                Return ""
+            End If
+            adapter.endExclusive()
             adapter.freePort()
 
             ' These strings go into the log line in place of numbers.

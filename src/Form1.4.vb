@@ -12,13 +12,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Polls channel 2. Each call starts on the primary sensor and clears the backup flag, label
-    ''' and message. Any exception in the Try counts as a sensor failure, including a non-numeric
-    ''' setpoint box. Always returns "".
+    ''' and message. An exception before the sensor is read counts as a sensor failure; a later one,
+    ''' such as a non-numeric setpoint box, leaves the reading and switches nothing on this pass.
+    ''' Always returns "".
     ''' </summary>
     Private Function getReading2(ByVal querySensor As String, ByVal queryPort As String)
         LabelBU2.Visible = False
         tMessage2.Text = ""
         My.Settings.BackupSensor2Activated = False
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
         Try
             Dim temperatureReading As Decimal = Nothing
@@ -34,7 +36,7 @@ Partial Public Class Form1
             Dim os As com.dalsemi.onewire.container.OneWireSensor
 
             ' Port must be exclusive while the device is read. On success it is ended and freed
-            ' below, and on failure the Catch frees the port.
+            ' below, and on a failed read the Catch ends and frees it.
             adapter = OneWireAccessProvider.getAdapter("{DS9490}", queryPort)
             adapter.beginExclusive(True)
             adapter.setSpeed(adapter.SPEED_REGULAR)
@@ -61,6 +63,7 @@ Partial Public Class Form1
 
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
             lblCurrentTemp2.Text = Decimal.Round(temperatureReading, 1).ToString
             lblCurrentHumidity2.Text = Decimal.Round(humidityReading, 1).ToString
 
@@ -108,10 +111,10 @@ Partial Public Class Form1
 
                 If (temperatureReading > (newSetPoint + 5)) Then                                                                             'TEMP HIGH
                     email = True
-                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
+                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
                 ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                        'TEMP LOW
                     email = True
-                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
+                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
                 End If
 
                 ' Only low humidity alerts, and only in setpoint mode. That is the same check that
@@ -132,6 +135,11 @@ Partial Public Class Form1
 
             Return ""
         Catch ex As Exception
+            If sensorRead Then
+                tMessage2.Text = "2a3 " + ex.Message
+                Return ""
+            End If
+            adapter.endExclusive()
             adapter.freePort()
 
             ' A non-empty backup ID means a backup is configured.
@@ -169,6 +177,7 @@ Partial Public Class Form1
     ''' correction settings and otherwise repeats the same control and alert rules.
     ''' </summary>
     Private Function getReading2_BU(ByVal querySensor As String, ByVal queryPort As String)
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
         Try
             Dim temperatureReading As Decimal
             Dim humidityReading As Decimal
@@ -205,6 +214,7 @@ Partial Public Class Form1
 
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
             lblCurrentTemp2.Text = Decimal.Round(temperatureReading, 1).ToString
             lblCurrentHumidity2.Text = Decimal.Round(humidityReading, 1).ToString
 
@@ -250,10 +260,10 @@ Partial Public Class Form1
 
                 If (temperatureReading > (newSetPoint + 5)) Then                                                                             'TEMP HIGH
                     email = True
-                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
+                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
                 ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                        'TEMP LOW
                     email = True
-                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
+                    EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
                 End If
 
                 If (rMistModeSetpoint2.Checked = True) Then
@@ -272,8 +282,13 @@ Partial Public Class Form1
 
             Return ""
         Catch ex As Exception
+            If sensorRead Then
+                tMessage2.Text = "2a3b " + ex.Message
+                Return ""
+            End If
             ' Outputs are not switched on this path if the read fails, so equipment keeps its last
             ' state.
+            adapter.endExclusive()
             adapter.freePort()
 
             lblCurrentTemp2.Text = "err.bu"
@@ -298,6 +313,7 @@ Partial Public Class Form1
         LabelBU3.Visible = False
         tMessage3.Text = ""
         My.Settings.BackupSensor3Activated = False
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
         Try
             Dim temperatureReading As Decimal = Nothing
@@ -311,8 +327,8 @@ Partial Public Class Form1
             Dim owc As com.dalsemi.onewire.container.OneWireContainer41
             Dim os As com.dalsemi.onewire.container.OneWireSensor
 
-            ' Port must be exclusive while the device is read. On failure the Catch frees the
-            ' port.
+            ' Port must be exclusive while the device is read. On a failed read the Catch ends and
+            ' frees it.
             adapter = OneWireAccessProvider.getAdapter("{DS9490}", queryPort)
             adapter.beginExclusive(True)
             adapter.setSpeed(adapter.SPEED_REGULAR)
@@ -335,6 +351,7 @@ Partial Public Class Form1
 
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
             lblCurrentTemp3.Text = Decimal.Round(temperatureReading, 1).ToString
             lblCurrentHumidity3.Text = Decimal.Round(humidityReading, 1).ToString
 
@@ -379,10 +396,10 @@ Partial Public Class Form1
 
                 If (temperatureReading > (newSetPoint + 5)) Then                                                                              'TEMP HIGH
                     email = True
-                    EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
+                    EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool3.Text & " degrees. "
                 ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                               'TEMP LOW
                     email = True
-                    EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool3.Text & " degrees. "
+                    EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
                 End If
 
                 If (rMistModeSetpoint3.Checked = True) Then
@@ -400,6 +417,11 @@ Partial Public Class Form1
 
             Return ""
         Catch ex As Exception
+            If sensorRead Then
+                tMessage3.Text = "3 " + ex.Message
+                Return ""
+            End If
+            adapter.endExclusive()
             adapter.freePort()
 
             ' A non-empty backup ID means a backup is configured.

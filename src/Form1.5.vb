@@ -23,6 +23,7 @@ Partial Public Class Form1
         Dim lowSetpoint_C As Decimal
         Dim lowSetpoint_Calc As Decimal
         Dim lowSetpoint_M As Decimal
+        Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
 
         Try
@@ -66,6 +67,7 @@ Partial Public Class Form1
             ' hold covers only the sensor read.
             adapter.endExclusive()
             adapter.freePort()
+            sensorRead = True
 
             ' Decimal.Round rounds halves to even, so 21.25 shows as 21.2.
             lblCurrentTemp3.Text = Decimal.Round(reading3bu, 1).ToString
@@ -130,13 +132,13 @@ Partial Public Class Form1
                     If reading3bu > highSetpoint + 5 Then
                         sendEmail = True
                         messageToSend = "Moist Room Channel 3 temperature is at " & reading3bu.ToString & " degrees " & _
-                        "(Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
+                        "(Upper Setpoint is " & tUpperCool3.Text & " degrees. "
 
                         'SEND EMAIL
                     ElseIf reading3bu < lowSetpoint - 5 Then
                         sendEmail = True
                         messageToSend = "Moist Room Channel 3 temperature is at " & reading3bu.ToString & " degrees " & _
-                                "(Upper Setpoint is " & tUpperCool3.Text & " degrees. "
+                                "(Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
                     End If
 
                     ' Humidity is only checked on the low side and only in setpoint mode. Its text
@@ -162,8 +164,13 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
-            ' On any failure the port is freed and the labels show err.bu. The relays keep
-            ' whatever state they had.
+            If sensorRead Then
+                tMessage3.Text = "3b " & ex.Message
+                Return ""
+            End If
+            ' When the read fails, the adapter is released and the labels show err.bu. The relays
+            ' keep whatever state they had.
+            adapter.endExclusive()
             adapter.freePort()
             lblCurrentTemp3.Text = "err.bu"
             lblCurrentHumidity3.Text = "err.bu"

@@ -185,10 +185,11 @@ Partial Public Class Form1
         If IsNumeric(tUpperCool1.Text) = True Then
             Dim uc, hl As Decimal
             uc = CDec(tUpperCool1.Text)
-            hl = CDec(tLowerHeat1.Text)
+            If IsNumeric(tLowerHeat1.Text) Then hl = CDec(tLowerHeat1.Text)
             ' The high setpoint must be more than 3 above the low one: with a low of 70, 73 is
-            ' rejected and 73.1 is accepted. tLowerHeat1 must hold a number, or CDec throws here.
-            If uc <= hl + 3 Then
+            ' rejected and 73.1 is accepted. A low box that is not a number is not compared; its
+            ' own Leave check resets it.
+            If IsNumeric(tLowerHeat1.Text) AndAlso uc <= hl + 3 Then
                 MessageBox.Show("Temp. Hig???h Setpoint must be at least 3 degrees above Low Setpoint")
                 ' Setting Text raises TextChanged, so this fallback of 75 is also saved to
                 ' TsetpointHIGH1.
@@ -353,9 +354,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sends one plain message from the configured sender to one recipient over SMTP port 25,
-    ''' logging in with the sender address and the stored password. Any failure, including an empty
-    ''' or malformed address, only sets the message label.
+    ''' Sends one plain message from the configured sender to one recipient over SMTP port 25 with
+    ''' STARTTLS, logging in with the sender address and the stored password. Any failure, including
+    ''' an empty or malformed address or a server without STARTTLS, only sets the message label.
     ''' </summary>
     Private Sub ExecuteEmail(ByVal EmailMessage As String, ByVal Subject As String)
         Try
@@ -386,6 +387,7 @@ Partial Public Class Form1
 
 
             mySmtpClient = New System.Net.Mail.SmtpClient(EmailSMTP, 25)
+            mySmtpClient.EnableSsl = True
             basicAuth = New Net.NetworkCredential(EmailFrom, EmailPassword)
             mySmtpClient.Credentials = basicAuth
             mySmtpClient.Send(MyEmailMessage)
@@ -465,18 +467,19 @@ Partial Public Class Form1
                 ' channel 1 alone. The other room columns are written as NULL.
                 Dim slabel As String = "INSERT INTO ROOM_LOG (ROOM_ID, LOGTIME, TEMP, HUMIDITY, SOURCE, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
                     "(@room, @logtime, @temp, @humidity, @source, NULL, NULL, NULL, NULL, NULL, NULL)"
-                Dim myConnection As New SqlConnection(clabel)
-                Dim myCommand As New SqlCommand(slabel, myConnection)
-                myCommand.Parameters.AddWithValue("@room", My.Settings.REMOTE_Room1)
-                ' The time goes in as text in the machine's current culture format, while the DB2
-                ' branch uses a fixed timestamp pattern.
-                myCommand.Parameters.AddWithValue("@logtime", CStr(DateTime.Now))
-                myCommand.Parameters.AddWithValue("@temp", avgT)
-                myCommand.Parameters.AddWithValue("@humidity", avgH)
-                myCommand.Parameters.AddWithValue("@source", host)
-                myConnection.Open()
-                myCommand.ExecuteNonQuery()
-                myConnection.Close()
+                Using myConnection As New SqlConnection(clabel)
+                    Dim myCommand As New SqlCommand(slabel, myConnection)
+                    myCommand.Parameters.AddWithValue("@room", My.Settings.REMOTE_Room1)
+                    ' The time goes in as a date and time value, while the DB2 branch uses a fixed
+                    ' timestamp pattern.
+                    myCommand.Parameters.AddWithValue("@logtime", DateTime.Now)
+                    myCommand.Parameters.AddWithValue("@temp", avgT)
+                    myCommand.Parameters.AddWithValue("@humidity", avgH)
+                    myCommand.Parameters.AddWithValue("@source", host)
+                    myConnection.Open()
+                    myCommand.ExecuteNonQuery()
+                    myConnection.Close()
+                End Using
             Else
                 'send data to DB2 server
                 Dim clabel As String = "Database=" & db & ";User ID=" & uID & ";Password=" & pwd & ";Server=" & ds & ":" & port & ""
@@ -485,18 +488,19 @@ Partial Public Class Form1
                 ' as the current maximum plus 1, so an empty table starts at 1.
                 Dim slabel = "INSERT INTO IXRIVO.MOIST_ROOM (LOG_ID, FROM_PC, LOGTIME, ROOM_ID1, TEMP1, HUMIDITY1, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
                     "((SELECT COALESCE (MAX(LOG_ID), 0) + 1 FROM IXRIVO.MOIST_ROOM), ?, ?, ?, ?, ?, 0, NULL, NULL, 0, NULL, NULL)"
-                Dim myConnection As New DB2Connection(clabel)
-                Dim myCommand As New DB2Command(slabel, myConnection)
-                myCommand.Parameters.Add(New DB2Parameter("FROM_PC", host))
-                ' This is the DB2 timestamp text form: date parts joined by dashes, time parts by
-                ' dots, microseconds last.
-                myCommand.Parameters.Add(New DB2Parameter("LOGTIME", Format(DateTime.Now, "yyyy-MM-dd-HH.mm.ss.ffffff")))
-                myCommand.Parameters.Add(New DB2Parameter("ROOM_ID1", My.Settings.REMOTE_Room1))
-                myCommand.Parameters.Add(New DB2Parameter("TEMP1", avgT))
-                myCommand.Parameters.Add(New DB2Parameter("HUMIDITY1", avgH))
-                myConnection.Open()
-                myCommand.ExecuteNonQuery()
-                myConnection.Close()
+                Using myConnection As New DB2Connection(clabel)
+                    Dim myCommand As New DB2Command(slabel, myConnection)
+                    myCommand.Parameters.Add(New DB2Parameter("FROM_PC", host))
+                    ' This is the DB2 timestamp text form: date parts joined by dashes, time parts by
+                    ' dots, microseconds last.
+                    myCommand.Parameters.Add(New DB2Parameter("LOGTIME", Format(DateTime.Now, "yyyy-MM-dd-HH.mm.ss.ffffff")))
+                    myCommand.Parameters.Add(New DB2Parameter("ROOM_ID1", My.Settings.REMOTE_Room1))
+                    myCommand.Parameters.Add(New DB2Parameter("TEMP1", avgT))
+                    myCommand.Parameters.Add(New DB2Parameter("HUMIDITY1", avgH))
+                    myConnection.Open()
+                    myCommand.ExecuteNonQuery()
+                    myConnection.Close()
+                End Using
             End If
 
             ' Success appends to the message label, while the error branch replaces it.

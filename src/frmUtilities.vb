@@ -27,8 +27,7 @@ Public Class frmUtilities
                 .StopBits = StopBits.One
             End With
 
-            ' If Open or Write fails, the empty Catch swallows the error and the prompt below is
-            ' not shown.
+            ' If Open or Write fails, the error is shown in place of the prompt below.
             SerialPort1.Open()
 
             SerialPort1.Write("N0" & vbCr)
@@ -39,7 +38,7 @@ Public Class frmUtilities
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -111,8 +110,8 @@ Public Class frmUtilities
     End Sub
 
     ''' <summary>
-    ''' Sends the off command the same way as Button1_Click, with no confirmation message. Failures
-    ''' are silent.
+    ''' Sends the off command the same way as Button1_Click, with no confirmation message. A failure
+    ''' is shown.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         Try
@@ -138,7 +137,7 @@ Public Class frmUtilities
             SerialPort1.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -200,11 +199,18 @@ Public Class frmUtilities
     End Sub
 
     ''' <summary>
-    ''' CDec throws on text that is empty, a lone "-" or ".", or has more than one sign or point.
-    ''' Nothing catches it, so the handler stops before My.Settings.Save and the form stays open.
+    ''' A correction that is not a number (empty, a lone "-" or ".", or more than one sign or point)
+    ''' is reported before any setting changes, and the form stays open.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         'Button3 : SAVE AND CLOSE
+
+        For Each box As TextBox In {c1t, c1tb, c1h, c1hb, c2t, c2tb, c2h, c2hb, c3t, c3tb, c3h, c3hb}
+            If Not IsNumeric(box.Text) Then
+                MessageBox.Show("Corrections must be numeric.")
+                Exit Sub
+            End If
+        Next
 
         My.Settings.M_Correction1 = CDec(c1t.Text)
         My.Settings.M_Correction1bu = CDec(c1tb.Text)
@@ -266,7 +272,8 @@ Public Class frmUtilities
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
-        ' Send fails on a blank or malformed address, a refused login or an unreachable server.
+        ' Send fails on a blank or malformed address, a refused login, a server without STARTTLS or
+        ' an unreachable server.
         ' The error text is shown in Label1.
         Try
             Dim strFromEmail As String = mailAddress.Text
@@ -290,9 +297,10 @@ Public Class frmUtilities
 
             objMessage.Body = "Test message from Moist Room Controller [Notification]. Notification Email is working properly."
 
-            ' Port 25 is fixed and SSL is not enabled. The sender address doubles as the login
-            ' user name.
+            ' Port 25 is fixed, and the login goes over STARTTLS only. The sender address doubles as
+            ' the login user name.
             Dim objSmtp As New SmtpClient(strServer, 25)
+            objSmtp.EnableSsl = True
 
             Dim objCredential As New NetworkCredential(strFromEmail, strPassword)
 

@@ -7,8 +7,9 @@
 # - the relay controller: for each of /dev/ttyUSB7, 8 and 9 a socat pty whose device end appends
 #   every command that it receives to $STANDINS_DIR/ttyUSBn.log;
 # - Mono's serial line on a pty: MONO_CFG_DIR, made here from /etc/mono (see serial_config below);
-# - SMTP on localhost port 25: Python's standard smtpd DebuggingServer, which prints each message
-#   that it receives to $STANDINS_DIR/smtp.log;
+# - SMTP on localhost port 25: stubs/Smtp, on the SmtpServer package, with STARTTLS on a certificate
+#   for localhost made here and trusted in this user's Mono store; it prints each message that it
+#   receives to $STANDINS_DIR/smtp.log;
 # - PostgreSQL on localhost port 5432 for the DB2 stand-in in stubs/DB2: database, user and
 #   password moistroom, with the table of db2-schema.sql.
 # Each stand-in is left running when it was already up; MONO_IOMAP=all is set for the program.
@@ -48,8 +49,17 @@ serial_config() {
 }
 export MONO_CFG_DIR=$(serial_config)
 
-if ! pgrep -f "smtpd -n -c DebuggingServer" >/dev/null; then
-  PYTHONWARNINGS=ignore python3 -u -m smtpd -n -c DebuggingServer localhost:25 >> "$STANDINS_DIR/smtp.log" 2>/dev/null &
+# Mono's SmtpClient speaks TLS 1.0 alone, which the machine's OpenSSL refuses unless told otherwise.
+if ! pgrep -f "Smtp.dll" >/dev/null; then
+  if [ ! -f "$STANDINS_DIR/smtp.pfx" ]; then
+    (umask 077; openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=localhost -addext subjectAltName=DNS:localhost \
+      -keyout "$STANDINS_DIR/smtp.key" -out "$STANDINS_DIR/smtp.pem" 2>/dev/null &&
+      openssl pkcs12 -export -in "$STANDINS_DIR/smtp.pem" -inkey "$STANDINS_DIR/smtp.key" -out "$STANDINS_DIR/smtp.pfx" -passout pass:)
+    cert-sync --quiet --user "$STANDINS_DIR/smtp.pem"
+  fi
+  printf 'openssl_conf = init\n[init]\nssl_conf = ssl\n[ssl]\nsystem_default = tls\n[tls]\nMinProtocol = TLSv1\nCipherString = DEFAULT@SECLEVEL=0\n' > "$STANDINS_DIR/openssl.cnf"
+  dotnet build -v q -nologo -o "$STANDINS_DIR/smtp" "$here/Smtp" >/dev/null
+  OPENSSL_CONF=$STANDINS_DIR/openssl.cnf dotnet "$STANDINS_DIR/smtp/Smtp.dll" "$STANDINS_DIR/smtp.pfx" >> "$STANDINS_DIR/smtp.log" 2>&1 &
 fi
 
 read -r pg_version pg_cluster pg_rest < <(pg_lsclusters -h | head -n 1)

@@ -187,6 +187,20 @@ Public Class RecordingTests
     End Sub
 
     <Fact>
+    Public Sub ASetpointThatIsNotANumberIsNoSensorFailure()
+        Settings.SensorID1BU = SensorB
+        form.bConnect.PerformClick()
+        SetBus("USB1 " & SensorA & " 21.0 62", "USB1 " & SensorB & " 25.0 70")
+        form.tUpperCool1.Text = ""
+        form.bStart.PerformClick()
+        Assert.EndsWith(", 69.8, 60", LogLines()(0))
+        SetBus("USB1 " & SensorB & " 25.0 70")
+        form.bStop.PerformClick()
+        form.bStart.PerformClick()
+        Assert.EndsWith(", 77, 68, Ch.1 B.U. Sensor", LogLines()(1))
+    End Sub
+
+    <Fact>
     Public Sub FailedBackupOfChannelThreeGivesErrBuAndItsNoticeGoesToChannelThree()
         Settings.Ch3Active = True
         Settings.SensorID3 = SensorC

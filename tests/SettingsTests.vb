@@ -79,6 +79,10 @@ Public Class SettingsTests
         Leave("tLowerHeat_Leave")
         Assert.Equal("72.5", form.tLowerHeat1.Text)
         Assert.Equal(5, messages.Count)
+        form.tLowerHeat1.Text = ""
+        form.tUpperCool1.Text = "80"
+        Leave("tUpperCool_Leave")
+        Assert.Equal("80", form.tUpperCool1.Text)
     End Sub
 
     <Fact>

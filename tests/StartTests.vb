@@ -26,6 +26,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub StartWithAFailedSensorScanStillShowsTheSavedSettings()
+        FreshSettings()
+        Settings.TsetpointHIGH1 = 80
+        SetBus("PORT1 " & SensorA & " 20.0 60")
+        Using form = LoadForm1()
+            Assert.Equal("80", form.tUpperCool1.Text)
+            Assert.NotEqual("", form.LabelMessage1.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExitTurnsEveryRelayOffClearsBackupFlagsAndKeepsSettings()
         FreshSettings()
         Settings.Save()

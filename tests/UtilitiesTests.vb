@@ -26,7 +26,7 @@ Public Class UtilitiesTests
 
     <Fact>
     Public Sub ControllerCheckSendsAllOnAndAllOffOnTheChosenPort()
-        Using New Dialogs(Sub(d) ClickButton(d, "OK"))
+        Using messages As New Dialogs(Sub(d) ClickButton(d, "OK"))
             Using utilities As New Global.MoistRoom3.frmUtilities
                 utilities.Show()
                 utilities.ComboPorts1.SelectedItem = "/dev/ttyUSB8"
@@ -34,6 +34,10 @@ Public Class UtilitiesTests
                 Assert.Equal("N0", Relay(8))
                 utilities.Button2.PerformClick()
                 Assert.Equal("F0", Relay(8))
+                Assert.Single(messages.Seen)
+                utilities.ComboPorts1.Text = "/dev/ttyUSB5"
+                utilities.Button2.PerformClick()
+                Assert.Equal(2, messages.Seen.Count)
             End Using
         End Using
         Assert.Equal("", Relay(7))
@@ -61,6 +65,20 @@ Public Class UtilitiesTests
         Assert.Equal({"C", "C", "C", "C", "Temp. Control Range"}, {form.Label17.Text, form.Label3.Text, form.Label14.Text, form.Label60.Text, form.Label4.Text})
         Settings.Reload()
         Assert.Equal("C", Settings.TempUnits)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithACorrectionThatIsNotANumberSavesNothingAndStaysOpen()
+        Dim stillOpen As Boolean
+        WithUtilities(Sub(u)
+                          u.c1t.Text = "2"
+                          u.c3hb.Text = "-"
+                          u.Button3.PerformClick()
+                          stillOpen = u.Visible
+                          u.Button4.PerformClick()
+                      End Sub)
+        Assert.True(stillOpen)
+        Assert.Equal(0D, Settings.M_Correction1)
     End Sub
 
     <Fact>

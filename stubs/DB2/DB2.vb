@@ -6,6 +6,7 @@ Imports Npgsql
 
 Namespace IBM.Data.DB2
     Public Class DB2Connection
+        Implements IDisposable
         Friend ReadOnly Connection As NpgsqlConnection
 
         Public Sub New(ByVal connectionString As String)
@@ -27,6 +28,10 @@ Namespace IBM.Data.DB2
 
         Public Sub Close()
             Connection.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Connection.Dispose()
         End Sub
     End Class
 
