@@ -61,7 +61,7 @@ Partial Class Form1
     Friend WithEvents ButtonChangeAssign1 As System.Windows.Forms.Button
     Friend WithEvents ButtonChangeAssign2 As System.Windows.Forms.Button
     Friend WithEvents ButtonChangeAssign3 As System.Windows.Forms.Button
-    Friend WithEvents SettingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents Label25 As System.Windows.Forms.Label

@@ -11,7 +11,7 @@ Imports IBM.Data.DB2
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
+    Private Sub UtilitiesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UtilitiesToolStripMenuItem.Click
 
         Dim Utilities As frmUtilities = New frmUtilities()
         Utilities.ShowDialog(Me)
@@ -38,7 +38,7 @@ Partial Public Class Form1
             Me.Label36.Text = "C"
             Me.Label60.Text = "C"
         End If
-    End Sub 'END SettingsToolStripMenuItem_Click
+    End Sub 'END UtilitiesToolStripMenuItem_Click
 
     Private Sub bNewFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bNewFile.Click
 

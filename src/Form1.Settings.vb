@@ -301,7 +301,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem1.Click
+    Private Sub ViewSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSettingsToolStripMenuItem.Click
         Dim settingsform As New frmSettings
         settingsform.Show()
     End Sub

@@ -332,7 +332,7 @@ Partial Public Class Form1
     End Sub
 
     'Closes the form when this menu item is clicked
-    Private Sub UtilitiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UtilitiesToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Closing this form runs the normal form-closing events.
         Me.Close()
     End Sub

@@ -18,7 +18,7 @@ Public Class StartTests
                                     form.xSensor1bu.Text, form.rad2Channel.Checked, form.TabChannels.TabPages.Count, form.ComboPorts1.Text,
                                     form.ComboPorts2.BackColor = Drawing.Color.Khaki, form.bStart.Enabled, form.Timer1.Enabled,
                                     String.Join(",", form.ListSensors.Items.Cast(Of String)))
-                form.UtilitiesToolStripMenuItem.PerformClick()
+                form.ExitToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal("80|90|5|" & SensorA & "|" & SensorC & "|None|True|2|/dev/ttyUSB7|True|False|True|" &
                      SensorA & " Channel 1," & SensorB & " Not Assigned," & SensorC & " Channel 2", shown)
@@ -46,7 +46,7 @@ Public Class StartTests
                 form.tUpperCool1.Text = "82"
                 form.tMistON1.Text = "4"
                 Settings.BackupSensor1Activated = True
-                form.UtilitiesToolStripMenuItem.PerformClick()
+                form.ExitToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal("F1 F2 F3", Relay(7))
         Assert.Equal("F1 F2 F3", Relay(8))

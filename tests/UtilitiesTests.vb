@@ -20,7 +20,7 @@ Public Class UtilitiesTests
         Using New Dialogs(Sub(d)
                               If TypeOf d Is Global.MoistRoom3.frmUtilities Then use(d) Else ClickButton(d, "OK")
                           End Sub)
-            form.SettingsToolStripMenuItem.PerformClick()
+            form.UtilitiesToolStripMenuItem.PerformClick()
         End Using
     End Sub
 
@@ -112,7 +112,7 @@ Public Class UtilitiesTests
 
     <Fact>
     Public Sub ViewSettingsListsEachSettingWithItsValue()
-        form.SettingsToolStripMenuItem1.PerformClick()
+        form.ViewSettingsToolStripMenuItem.PerformClick()
         Using view = OpenForm(Of Global.MoistRoom3.frmSettings)()
             Dim lines = view.ListSettings.Items.Cast(Of String).ToList()
             Assert.Contains("SensorID1 = " & SensorA, lines)
