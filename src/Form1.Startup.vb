@@ -38,45 +38,45 @@ Partial Public Class Form1
             tLowerMist3.Text = My.Settings.HsetpointLOW3
 
             'Find what ports are availible to the computer to supply the values for the drop-down boxes for the serial ports
-            Dim XXX As Boolean = False
-            Dim YYY As Boolean = False
-            Dim ZZZ As Boolean = False
+            Dim savedPort1Found As Boolean = False
+            Dim savedPort2Found As Boolean = False
+            Dim savedPort3Found As Boolean = False
             Dim i As Integer
             ' Each box gets the full list of ports. The flag records whether the saved port is
             ' still among them, and SelectedItem is set only when it is.
             For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
                 ComboPorts1.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
                 If My.Settings.SerialPort1 = My.Computer.Ports.SerialPortNames.Item(i) Then
-                    XXX = True
+                    savedPort1Found = True
                 End If
             Next i
             For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
                 ComboPorts2.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
                 If My.Settings.SerialPort2 = My.Computer.Ports.SerialPortNames.Item(i) Then
-                    YYY = True
+                    savedPort2Found = True
                 End If
             Next i
             For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
                 ComboPorts3.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
                 If My.Settings.SerialPort3 = My.Computer.Ports.SerialPortNames.Item(i) Then
-                    ZZZ = True
+                    savedPort3Found = True
                 End If
             Next i
-            If XXX = True Then
+            If savedPort1Found = True Then
                 ComboPorts1.SelectedItem = My.Settings.SerialPort1
             Else
                 'Turn background of the box khaki if the value from My.Settings isn't in the list of availible serial ports
                 ComboPorts1.BackColor = Color.Khaki
             End If
 
-            If YYY = True Then
+            If savedPort2Found = True Then
                 ComboPorts2.SelectedItem = My.Settings.SerialPort2
             Else
                 'Turn background of the box khaki if the value from My.Settings isn't in the list of availible serial ports
                 ComboPorts2.BackColor = Color.Khaki
             End If
 
-            If ZZZ = True Then
+            If savedPort3Found = True Then
                 ComboPorts3.SelectedItem = My.Settings.SerialPort3
             Else
                 'Turn background of the box khaki if the value from My.Settings isn't in the list of availible serial ports

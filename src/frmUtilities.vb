@@ -7,7 +7,7 @@ Imports System.Net.Mail
 ''' </summary>
 Public Class frmUtilities
 
-    Public Shared myString As String
+    Public Shared SavedTempUnits As String
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         'Button1 - Switch Controller Channels ON
@@ -258,11 +258,11 @@ Public Class frmUtilities
         End If
         If rFahrenheit.Checked Then
             My.Settings.TempUnits = "F"
-            ' myString is set only here. Until a save in this session, it stays Nothing.
-            myString = "F"
+            ' SavedTempUnits is set only here. Until a save in this session, it stays Nothing.
+            SavedTempUnits = "F"
         Else
             My.Settings.TempUnits = "C"
-            myString = "C"
+            SavedTempUnits = "C"
         End If
 
         My.Settings.Save()

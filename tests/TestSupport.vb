@@ -37,7 +37,7 @@ Friend Module TestSupport
         Settings.SerialPort3 = "/dev/ttyUSB9"
         Settings.Filepath = Path.Combine(StandIns, "test-log.txt")
         File.WriteAllText(Settings.Filepath, "")
-        Global.MoistRoom3.frmUtilities.myString = Nothing
+        Global.MoistRoom3.frmUtilities.SavedTempUnits = Nothing
     End Sub
 
     ''' <summary>Form1 created, shown and loaded as the program does.</summary>
