@@ -3,10 +3,6 @@ Imports com.dalsemi.onewire
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region "Channel 2"
 
 
@@ -25,15 +21,13 @@ Partial Public Class Form1
         Try
             Dim temperatureReading As Decimal = Nothing
             Dim humidityReading As Decimal = Nothing
-            Dim newSetPoint As Decimal
-            Dim newSetPoint2 As Decimal
-            Dim newSetPoint_Above As Decimal
-            Dim newSetPoint2_Above As Decimal
-            Dim newDeHumidifySetPoint As Decimal
-            ' Holds 33 elements (0 to 32) but is replaced by the array readDevice returns.
-            Dim currentState(32) As SByte
+            Dim decUpperCool As Decimal
+            Dim decLowerTemp As Decimal
+            Dim decUpperTemp As Decimal
+            Dim decLowerHeat As Decimal
+            Dim decLowerMist As Decimal
+            Dim currentState() As SByte
             Dim owc As com.dalsemi.onewire.container.OneWireContainer41
-            Dim os As com.dalsemi.onewire.container.OneWireSensor
 
             ' Port must be exclusive while the device is read. On success it is ended and freed
             ' below, and on a failed read the Catch ends and frees it.
@@ -42,8 +36,7 @@ Partial Public Class Form1
             adapter.setSpeed(adapter.SPEED_REGULAR)
             'find the device you wish to examine...
             owc = adapter.getDeviceContainer(querySensor)
-            os = owc
-            currentState = os.readDevice()
+            currentState = owc.readDevice()
             ' The temperature conversion writes into currentState, and getTemperature and
             ' getHumidity read from that same state.
             owc.doTemperatureConvert(currentState)
@@ -68,23 +61,23 @@ Partial Public Class Form1
             lblCurrentHumidity2.Text = Decimal.Round(humidityReading, 1).ToString
 
 
-            newSetPoint = CDec(tUpperCool2.Text)
+            decUpperCool = CDec(tUpperCool2.Text)
             ' These rely on implicit string-to-number conversion of the box text.
-            newSetPoint_Above = tUpperCool2.Text - 1
-            newSetPoint2_Above = tLowerHeat2.Text + 1
-            newSetPoint2 = CDec(tLowerHeat2.Text)
+            decUpperTemp = tUpperCool2.Text - 1
+            decLowerHeat = tLowerHeat2.Text + 1
+            decLowerTemp = CDec(tLowerHeat2.Text)
 
             ' With cool 75 and heat 60: at 75 or above, cool on and heat off. Between 74 and 75,
             ' heat off only. Between 60 and 61, cool off only. At 60 or below, heat on and cool
             ' off. From 61 to 74 inclusive no branch matches and outputs stay as they were.
-            If temperatureReading >= newSetPoint Then
+            If temperatureReading >= decUpperCool Then
                 TurnCoolON2()        'Turn On AC
                 TurnHeatOFF2()       'Turn Off Heat
-            ElseIf temperatureReading < newSetPoint And temperatureReading > newSetPoint_Above Then
+            ElseIf temperatureReading < decUpperCool And temperatureReading > decUpperTemp Then
                 TurnHeatOFF2()
-            ElseIf temperatureReading < newSetPoint2_Above And temperatureReading > newSetPoint2 Then
+            ElseIf temperatureReading < decLowerHeat And temperatureReading > decLowerTemp Then
                 TurnCoolOFF2()
-            ElseIf temperatureReading <= newSetPoint2 Then
+            ElseIf temperatureReading <= decLowerTemp Then
                 TurnHeatON2()
                 TurnCoolOFF2()       'Turn Off AC
             End If
@@ -93,12 +86,12 @@ Partial Public Class Form1
             ' is left unchanged, so it has hysteresis. When the mode is off, the mist is not
             ' switched here.
             If rMistModeSetpoint2.Checked = True Then
-                Dim newMistSetPoint As Decimal = CDec(tUpperMist2.Text)
-                newDeHumidifySetPoint = CDec(tLowerMist2.Text)
+                Dim decUpperMist As Decimal = CDec(tUpperMist2.Text)
+                decLowerMist = CDec(tLowerMist2.Text)
 
-                If humidityReading < newDeHumidifySetPoint Then
+                If humidityReading < decLowerMist Then
                     TurnMistOn2()
-                ElseIf humidityReading > newMistSetPoint Then
+                ElseIf humidityReading > decUpperMist Then
                     TurnMistOff2()
                 End If
             End If
@@ -109,18 +102,18 @@ Partial Public Class Form1
                 Dim email As Boolean = False
                 Dim EmailString As String = ""
 
-                If (temperatureReading > (newSetPoint + 5)) Then                                                                             'TEMP HIGH
+                If (temperatureReading > (decUpperCool + 5)) Then                                                                             'TEMP HIGH
                     email = True
                     EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
-                ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                        'TEMP LOW
+                ElseIf (temperatureReading < (decLowerTemp - 5)) Then                                                                        'TEMP LOW
                     email = True
                     EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
                 End If
 
                 ' Only low humidity alerts, and only in setpoint mode. That is the same check that
-                ' assigned newDeHumidifySetPoint above.
+                ' assigned decLowerMist above.
                 If (rMistModeSetpoint2.Checked = True) Then
-                    If (humidityReading < (newDeHumidifySetPoint - 5)) Then                                                                '% HUMIDITY LOW
+                    If (humidityReading < (decLowerMist - 5)) Then                                                                '% HUMIDITY LOW
                         email = True
                         ' Appended, so one email can carry both a temperature and a humidity line.
                         EmailString = EmailString + "Moist Room Channel 2 humidity is at " & humidityReading.ToString & "% (Lower Setpoint is " & tLowerMist2.Text & "%. "
@@ -181,13 +174,12 @@ Partial Public Class Form1
         Try
             Dim temperatureReading As Decimal
             Dim humidityReading As Decimal
-            Dim newSetPoint As Decimal
-            Dim newSetPoint2 As Decimal
-            Dim newSetPoint_Above As Decimal
-            Dim newSetPoint2_Above As Decimal
-            Dim newDeHumidifySetPoint As Decimal
+            Dim decUpperCool As Decimal
+            Dim decLowerTemp As Decimal
+            Dim decUpperTemp As Decimal
+            Dim decLowerHeat As Decimal
+            Dim decLowerMist As Decimal
             Dim owc As com.dalsemi.onewire.container.OneWireContainer41
-            Dim os As com.dalsemi.onewire.container.OneWireSensor
             Dim currentState() As SByte
 
             adapter = OneWireAccessProvider.getAdapter("{DS9490}", queryPort)
@@ -195,9 +187,7 @@ Partial Public Class Form1
             adapter.setSpeed(adapter.SPEED_REGULAR)
             'find the device you wish to examine...
             owc = adapter.getDeviceContainer(querySensor)
-            ReDim currentState(32)
-            os = owc
-            currentState = os.readDevice()
+            currentState = owc.readDevice()
             owc.doTemperatureConvert(currentState)
 
             ' The backup uses its own correction, added in Celsius before conversion as for the
@@ -222,32 +212,32 @@ Partial Public Class Form1
             LabelBU2.Visible = True
             tMessage2.Text = "Backup sensor will revert when recording is stopped or program is closed."
 
-            newSetPoint = CDec(tUpperCool2.Text)
-            newSetPoint_Above = tUpperCool2.Text - 1
-            newSetPoint2_Above = tLowerHeat2.Text + 1
-            newSetPoint2 = CDec(tLowerHeat2.Text)
+            decUpperCool = CDec(tUpperCool2.Text)
+            decUpperTemp = tUpperCool2.Text - 1
+            decLowerHeat = tLowerHeat2.Text + 1
+            decLowerTemp = CDec(tLowerHeat2.Text)
 
             ' Same bands as the primary, e.g. with cool 75 and heat 60 nothing changes from 61 to
             ' 74 inclusive.
-            If temperatureReading >= newSetPoint Then
+            If temperatureReading >= decUpperCool Then
                 TurnCoolON2()        'Turn On AC
                 TurnHeatOFF2()       'Turn Off Heat
-            ElseIf temperatureReading < newSetPoint And temperatureReading > newSetPoint_Above Then
+            ElseIf temperatureReading < decUpperCool And temperatureReading > decUpperTemp Then
                 TurnHeatOFF2()
-            ElseIf temperatureReading < newSetPoint2_Above And temperatureReading > newSetPoint2 Then
+            ElseIf temperatureReading < decLowerHeat And temperatureReading > decLowerTemp Then
                 TurnCoolOFF2()
-            ElseIf temperatureReading <= newSetPoint2 Then
+            ElseIf temperatureReading <= decLowerTemp Then
                 TurnHeatON2()
                 TurnCoolOFF2()       'Turn Off AC
             End If
 
             If rMistModeSetpoint2.Checked = True Then
-                Dim newMistSetPoint As Decimal = CDec(tUpperMist2.Text)
-                newDeHumidifySetPoint = CDec(tLowerMist2.Text)
+                Dim decUpperMist As Decimal = CDec(tUpperMist2.Text)
+                decLowerMist = CDec(tLowerMist2.Text)
 
-                If humidityReading < newDeHumidifySetPoint Then
+                If humidityReading < decLowerMist Then
                     TurnMistOn2()
-                ElseIf humidityReading > newMistSetPoint Then
+                ElseIf humidityReading > decUpperMist Then
                     TurnMistOff2()
                 End If
             End If
@@ -258,16 +248,16 @@ Partial Public Class Form1
                 Dim email As Boolean = False
                 Dim EmailString As String = ""
 
-                If (temperatureReading > (newSetPoint + 5)) Then                                                                             'TEMP HIGH
+                If (temperatureReading > (decUpperCool + 5)) Then                                                                             'TEMP HIGH
                     email = True
                     EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool2.Text & " degrees. "
-                ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                        'TEMP LOW
+                ElseIf (temperatureReading < (decLowerTemp - 5)) Then                                                                        'TEMP LOW
                     email = True
                     EmailString = "Moist Room Channel 2 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat2.Text & " degrees. "
                 End If
 
                 If (rMistModeSetpoint2.Checked = True) Then
-                    If (humidityReading < (newDeHumidifySetPoint - 5)) Then                                                                '% HUMIDITY LOW
+                    If (humidityReading < (decLowerMist - 5)) Then                                                                '% HUMIDITY LOW
                         email = True
                         EmailString = EmailString + "Moist Room Channel 2 humidity is at " & humidityReading.ToString & "% (Lower Setpoint is " & tLowerMist2.Text & "%. "
                     End If
@@ -318,14 +308,13 @@ Partial Public Class Form1
         Try
             Dim temperatureReading As Decimal = Nothing
             Dim humidityReading As Decimal = Nothing
-            Dim newSetPoint As Decimal
-            Dim newSetPoint2 As Decimal
-            Dim newSetPoint_Above As Decimal
-            Dim newSetPoint2_Above As Decimal
-            Dim newDeHumidifySetPoint As Decimal
-            Dim currentState(32) As SByte
+            Dim decUpperCool As Decimal
+            Dim decLowerTemp As Decimal
+            Dim decUpperTemp As Decimal
+            Dim decLowerHeat As Decimal
+            Dim decLowerMist As Decimal
+            Dim currentState() As SByte
             Dim owc As com.dalsemi.onewire.container.OneWireContainer41
-            Dim os As com.dalsemi.onewire.container.OneWireSensor
 
             ' Port must be exclusive while the device is read. On a failed read the Catch ends and
             ' frees it.
@@ -334,8 +323,7 @@ Partial Public Class Form1
             adapter.setSpeed(adapter.SPEED_REGULAR)
             'find the device you wish to examine...
             owc = adapter.getDeviceContainer(querySensor)
-            os = owc
-            currentState = os.readDevice()
+            currentState = owc.readDevice()
             owc.doTemperatureConvert(currentState)
             ' The correction is added in Celsius before any Fahrenheit conversion.
             temperatureReading = owc.getTemperature(currentState) + My.Settings.M_Correction3
@@ -356,21 +344,21 @@ Partial Public Class Form1
             lblCurrentHumidity3.Text = Decimal.Round(humidityReading, 1).ToString
 
 
-            newSetPoint = CDec(tUpperCool3.Text)
-            newSetPoint_Above = tUpperCool3.Text - 1
-            newSetPoint2_Above = tLowerHeat3.Text + 1
-            newSetPoint2 = CDec(tLowerHeat3.Text)
+            decUpperCool = CDec(tUpperCool3.Text)
+            decUpperTemp = tUpperCool3.Text - 1
+            decLowerHeat = tLowerHeat3.Text + 1
+            decLowerTemp = CDec(tLowerHeat3.Text)
 
             ' Same bands as channel 2. Between lower heat + 1 and upper cool - 1 inclusive,
             ' outputs are left unchanged.
-            If temperatureReading >= newSetPoint Then
+            If temperatureReading >= decUpperCool Then
                 TurnCoolON3()        'Turn On AC
                 TurnHeatOFF3()       'Turn Off Heat
-            ElseIf temperatureReading < newSetPoint And temperatureReading > newSetPoint_Above Then
+            ElseIf temperatureReading < decUpperCool And temperatureReading > decUpperTemp Then
                 TurnHeatOFF3()
-            ElseIf temperatureReading < newSetPoint2_Above And temperatureReading > newSetPoint2 Then
+            ElseIf temperatureReading < decLowerHeat And temperatureReading > decLowerTemp Then
                 TurnCoolOFF3()
-            ElseIf temperatureReading <= newSetPoint2 Then
+            ElseIf temperatureReading <= decLowerTemp Then
                 TurnHeatON3()
                 TurnCoolOFF3()       'Turn Off AC
             End If
@@ -378,12 +366,12 @@ Partial Public Class Form1
             ' Misting has hysteresis between the lower and upper mist values and only runs in
             ' setpoint mode.
             If rMistModeSetpoint3.Checked = True Then
-                Dim newMistSetPoint As Decimal = CDec(tUpperMist3.Text)
-                newDeHumidifySetPoint = CDec(tLowerMist3.Text)
+                Dim decUpperMist As Decimal = CDec(tUpperMist3.Text)
+                decLowerMist = CDec(tLowerMist3.Text)
 
-                If humidityReading < newDeHumidifySetPoint Then
+                If humidityReading < decLowerMist Then
                     TurnMistOn3()
-                ElseIf humidityReading > newMistSetPoint Then
+                ElseIf humidityReading > decUpperMist Then
                     TurnMistOff3()
                 End If
             End If
@@ -394,16 +382,16 @@ Partial Public Class Form1
                 Dim email As Boolean = False
                 Dim EmailString As String = ""
 
-                If (temperatureReading > (newSetPoint + 5)) Then                                                                              'TEMP HIGH
+                If (temperatureReading > (decUpperCool + 5)) Then                                                                              'TEMP HIGH
                     email = True
                     EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Upper Setpoint is " & tUpperCool3.Text & " degrees. "
-                ElseIf (temperatureReading < (newSetPoint2 - 5)) Then                                                                               'TEMP LOW
+                ElseIf (temperatureReading < (decLowerTemp - 5)) Then                                                                               'TEMP LOW
                     email = True
                     EmailString = "Moist Room Channel 3 temperature is at " & temperatureReading.ToString & " degrees (Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
                 End If
 
                 If (rMistModeSetpoint3.Checked = True) Then
-                    If (humidityReading < (newDeHumidifySetPoint - 5)) Then                                                                '% HUMIDITY LOW
+                    If (humidityReading < (decLowerMist - 5)) Then                                                                '% HUMIDITY LOW
                         email = True
                         EmailString = EmailString + "Moist Room Channel 3 humidity is at " & humidityReading.ToString & "% (Lower Setpoint is " & tLowerMist3.Text & "%. "
                     End If

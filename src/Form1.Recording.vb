@@ -301,7 +301,7 @@ Partial Public Class Form1
             Dim decCurrentHumi As Decimal
             decCurrentTemp = 0.0
             decCurrentHumi = 0.0
-            Dim state As SByte() = New SByte(32) {}
+            Dim state As SByte()
 
             ' Each read opens the adapter afresh and releases it afterwards, so channels and
             ' backups can share a port.
@@ -314,15 +314,14 @@ Partial Public Class Form1
                 .setSpeed(adapter.SPEED_REGULAR)
             End With
 
-            Dim t13 As OneWireContainer41 = CType(adapter.getDeviceContainer(querySensor), OneWireContainer41)
+            Dim owc As OneWireContainer41 = CType(adapter.getDeviceContainer(querySensor), OneWireContainer41)
 
-            Dim ds As OneWireSensor = CType(t13, OneWireSensor)
-            state = ds.readDevice
+            state = owc.readDevice
 
-            t13.doTemperatureConvert(state)
+            owc.doTemperatureConvert(state)
             ' The correction is added before the Fahrenheit conversion, so M_Correction1 is in
             ' Celsius. For example, 20.0 plus a 0.5 correction gives 20.5, which shows as 68.9 F.
-            decCurrentTemp = t13.getTemperature(state) + Convert.ToDouble(My.Settings.M_Correction1)
+            decCurrentTemp = owc.getTemperature(state) + My.Settings.M_Correction1
 
             If My.Settings.TempUnits = "F" Then
                 decCurrentTemp = (decCurrentTemp * 1.8) + 32
@@ -330,7 +329,7 @@ Partial Public Class Form1
 
             ' Humidity is shifted down 2 before the per-sensor correction. Anything above 99.9 is
             ' shown as 100.
-            decCurrentHumi = t13.getHumidity(state) - 2 + Convert.ToDouble(My.Settings.H_Correction1)
+            decCurrentHumi = owc.getHumidity(state) - 2 + My.Settings.H_Correction1
 
             If decCurrentHumi > 99.9 Then
                 decCurrentHumi = 100
@@ -471,7 +470,7 @@ Partial Public Class Form1
             Dim decCurrentHumi As Decimal
             decCurrentTemp = 0.0
             decCurrentHumi = 0.0
-            Dim state As SByte() = New SByte(32) {}
+            Dim state As SByte()
 
             adapter = OneWireAccessProvider.getAdapter("{DS9490}", queryPort)
 
@@ -480,20 +479,19 @@ Partial Public Class Form1
                 .setSpeed(adapter.SPEED_REGULAR)
             End With
 
-            Dim t13 As OneWireContainer41 = CType(adapter.getDeviceContainer(querySensor), OneWireContainer41)
+            Dim owc As OneWireContainer41 = CType(adapter.getDeviceContainer(querySensor), OneWireContainer41)
 
-            Dim ds As OneWireSensor = CType(t13, OneWireSensor)
-            state = ds.readDevice
+            state = owc.readDevice
 
-            t13.doTemperatureConvert(state)
+            owc.doTemperatureConvert(state)
             ' The backup sensor has its own temperature and humidity corrections, the bu settings.
-            decCurrentTemp = t13.getTemperature(state) + Convert.ToDouble(My.Settings.M_Correction1bu)
+            decCurrentTemp = owc.getTemperature(state) + My.Settings.M_Correction1bu
 
             If My.Settings.TempUnits = "F" Then
                 decCurrentTemp = (decCurrentTemp * 1.8) + 32
             End If
 
-            decCurrentHumi = t13.getHumidity(state) - 2 + Convert.ToDouble(My.Settings.H_Correction1bu)
+            decCurrentHumi = owc.getHumidity(state) - 2 + My.Settings.H_Correction1bu
 
             If decCurrentHumi > 99.9 Then
                 decCurrentHumi = 100

@@ -9,25 +9,23 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'public declarations
-
     '****************** BACKUP SENSOR READING *****************************************
     Private Function getReading3_BU(ByVal querySensor As String, ByVal queryPort As String)
         ' This reads the channel 3 backup sensor, shows the reading, drives the channel 3 relays
         ' and may email an alert. Both paths return an empty string, so callers get nothing useful
         ' back.
-        Dim reading3bu As Decimal
-        Dim reading3bu_Low_Setpoint As Decimal
-        Dim lowSetpoint As Decimal
-        Dim highSetpoint As Decimal
-        Dim lowSetpoint_C As Decimal
-        Dim lowSetpoint_Calc As Decimal
-        Dim lowSetpoint_M As Decimal
+        Dim decCurrentTemp As Decimal
+        Dim decCurrentHumi As Decimal
+        Dim decLowerTemp As Decimal
+        Dim decUpperCool As Decimal
+        Dim decLowerHeat As Decimal
+        Dim decUpperTemp As Decimal
+        Dim decLowerMist As Decimal
         Dim sensorRead As Boolean ' True once the sensor is read and the adapter released
 
 
         Try
-            Dim currentport As OneWireContainer41
+            Dim owc As OneWireContainer41
 
             adapter = OneWireAccessProvider.getAdapter("{DS9490}", queryPort)
 
@@ -36,31 +34,27 @@ Partial Public Class Form1
             adapter.beginExclusive(True)
             adapter.setSpeed(adapter.SPEED_REGULAR)
 
-            currentport = adapter.getDeviceContainer(querySensor)
+            owc = adapter.getDeviceContainer(querySensor)
 
-            Dim container41 As OneWireSensor
-            container41 = currentport
+            Dim state As SByte()
 
-            Dim state As sbyte()
-            ReDim state(32)
-
-            state = container41.readDevice()
-            currentport.doTemperatureConvert(state)
-            reading3bu = currentport.getTemperature(state) + My.Settings.M_Correction3bu
+            state = owc.readDevice()
+            owc.doTemperatureConvert(state)
+            decCurrentTemp = owc.getTemperature(state) + My.Settings.M_Correction3bu
             'NEW TEMP CAPTURE AS OF 30 DEC 2011
 
             'CONVERT TO FAHRENHEIT IF NECESSARY
             If My.Settings.TempUnits = "F" Then
                 ' Fahrenheit is derived after the correction is applied, so the correction is in
                 ' Celsius. For example, 25 becomes 77.
-                reading3bu = reading3bu * 1.8 + 32
+                decCurrentTemp = decCurrentTemp * 1.8 + 32
             End If
 
             ' Humidity is lowered by 2 before the saved correction is added, then capped. A raw
             ' 99.5 with a correction of 3 gives 100.5, which is stored as 100.
-            reading3bu_Low_Setpoint = currentport.getHumidity(state) - 2 + My.Settings.H_Correction3bu
-            If reading3bu_Low_Setpoint > 99.9 Then
-                reading3bu_Low_Setpoint = 100
+            decCurrentHumi = owc.getHumidity(state) - 2 + My.Settings.H_Correction3bu
+            If decCurrentHumi > 99.9 Then
+                decCurrentHumi = 100
             End If
 
             ' The adapter is released before the labels and relays are updated, so the exclusive
@@ -70,8 +64,8 @@ Partial Public Class Form1
             sensorRead = True
 
             ' Decimal.Round rounds halves to even, so 21.25 shows as 21.2.
-            lblCurrentTemp3.Text = Decimal.Round(reading3bu, 1).ToString
-            lblCurrentHumidity3.Text = Decimal.Round(reading3bu_Low_Setpoint, 1).ToString
+            lblCurrentTemp3.Text = Decimal.Round(decCurrentTemp, 1).ToString
+            lblCurrentHumidity3.Text = Decimal.Round(decCurrentHumi, 1).ToString
             LabelBU3.Visible = True
             tMessage3.Text = "Backup sensor will revert when recording is stopped or program is closed."
 
@@ -80,25 +74,25 @@ Partial Public Class Form1
             ' to 78 only the heater is switched off, from 70 to 71 only the cooler, and from 71 to
             ' 77 nothing is sent. A setpoint box that is not numeric throws on conversion here and
             ' ends in the Catch below, so no relay is switched on that pass.
-            highSetpoint = tUpperCool3.Text '78
-            lowSetpoint_Calc = tUpperCool3.Text - 1
-            lowSetpoint_C = tLowerHeat3.Text + 1
-            lowSetpoint = tLowerHeat3.Text
+            decUpperCool = tUpperCool3.Text '78
+            decUpperTemp = tUpperCool3.Text - 1
+            decLowerHeat = tLowerHeat3.Text + 1
+            decLowerTemp = tLowerHeat3.Text
 
 
 
             'TURN COOLER ON, HEAT OFF
-            If reading3bu >= highSetpoint Then
+            If decCurrentTemp >= decUpperCool Then
                 TurnCoolON3()
                 TurnHeatOFF3()
 
-            ElseIf reading3bu < highSetpoint And reading3bu > lowSetpoint_Calc Then
+            ElseIf decCurrentTemp < decUpperCool And decCurrentTemp > decUpperTemp Then
                 TurnHeatOFF3()
 
-            ElseIf reading3bu < lowSetpoint_C And reading3bu > lowSetpoint Then
+            ElseIf decCurrentTemp < decLowerHeat And decCurrentTemp > decLowerTemp Then
                 TurnCoolOFF3()
 
-            ElseIf reading3bu <= lowSetpoint Then
+            ElseIf decCurrentTemp <= decLowerTemp Then
                 TurnHeatON3()
                 TurnCoolOFF3()
             End If
@@ -106,15 +100,15 @@ Partial Public Class Form1
             'TURN MISTER ON/OFF
 
             If rMistModeSetpoint3.Checked = True Then
-                Dim HumidHighSet As Decimal = tUpperMist3.Text
-                lowSetpoint_M = tLowerMist3.Text
+                Dim decUpperMist As Decimal = tUpperMist3.Text
+                decLowerMist = tLowerMist3.Text
 
                 ' The gap between the two mist setpoints is a dead band. With ON at 96 and OFF at
                 ' 99, a reading from 96 to 99 keeps the mister in its last state. When setpoint
                 ' mode is off this method never touches the mister.
-                If reading3bu_Low_Setpoint < lowSetpoint_M Then
+                If decCurrentHumi < decLowerMist Then
                     TurnMistOn3()
-                ElseIf reading3bu_Low_Setpoint > HumidHighSet Then
+                ElseIf decCurrentHumi > decUpperMist Then
                     TurnMistOff3()
                 End If
 
@@ -129,15 +123,15 @@ Partial Public Class Form1
 
                     ' Alerts use a margin of 5 beyond the control setpoints, so with 70 and 78 an
                     ' email goes out above 83 or below 65.
-                    If reading3bu > highSetpoint + 5 Then
+                    If decCurrentTemp > decUpperCool + 5 Then
                         sendEmail = True
-                        messageToSend = "Moist Room Channel 3 temperature is at " & reading3bu.ToString & " degrees " & _
+                        messageToSend = "Moist Room Channel 3 temperature is at " & decCurrentTemp.ToString & " degrees " & _
                         "(Upper Setpoint is " & tUpperCool3.Text & " degrees. "
 
                         'SEND EMAIL
-                    ElseIf reading3bu < lowSetpoint - 5 Then
+                    ElseIf decCurrentTemp < decLowerTemp - 5 Then
                         sendEmail = True
-                        messageToSend = "Moist Room Channel 3 temperature is at " & reading3bu.ToString & " degrees " & _
+                        messageToSend = "Moist Room Channel 3 temperature is at " & decCurrentTemp.ToString & " degrees " & _
                                 "(Lower Setpoint is " & tLowerHeat3.Text & " degrees. "
                     End If
 
@@ -145,9 +139,9 @@ Partial Public Class Form1
                     ' is appended, so one email can carry both the temperature and the humidity
                     ' message.
                     If rMistModeSetpoint3.Checked = True Then
-                        If reading3bu_Low_Setpoint < lowSetpoint_M - 5 Then
+                        If decCurrentHumi < decLowerMist - 5 Then
                             sendEmail = True
-                            messageToSend = messageToSend & "Moist Room Channel 3 humidity is at " & reading3bu_Low_Setpoint.ToString & "% " & _
+                            messageToSend = messageToSend & "Moist Room Channel 3 humidity is at " & decCurrentHumi.ToString & "% " & _
                         "(Lower Setpoint is " & tLowerMist3.Text & "%. "
                             'SEND EMAIL
                         End If
