@@ -721,28 +721,23 @@ Partial Public Class Form1
                 Dim value As String = CStr(ListSensors.SelectedItem)
                 ' List items are the sensor ID, a space, then the nickname. An item with no space
                 ' makes IndexOf return -1, and Substring then throws.
-                tempSensor = value.Substring(0, value.IndexOf(" ") - 0)
+                tempSensor = value.Substring(0, value.IndexOf(" "))
 
-                Dim tempPortB As String
-                tempPortB = ""
+                tempPort = ""
 
-                Dim i As Integer = 0
-
-                For index As Integer = i To My.Settings.SensorAndPortArray.Count - 1
+                For index As Integer = 0 To My.Settings.SensorAndPortArray.Count - 1
                     Dim sensorAndPortArrayItem As String = My.Settings.SensorAndPortArray(index)
-                    Dim tempAC As String
+                    Dim entrySensor As String
                     ' Saved entries look like "ID [..USB..]". The -1 drops the space before the
                     ' bracket, so "ABC [USB1]" yields "ABC".
-                    tempAC = sensorAndPortArrayItem.Substring(0, sensorAndPortArrayItem.IndexOf("[") - 1)
-                    If tempAC = tempSensor Then
+                    entrySensor = sensorAndPortArrayItem.Substring(0, sensorAndPortArrayItem.IndexOf("[") - 1)
+                    If entrySensor = tempSensor Then
                         ' The port is the text from "USB" up to "]", which gives USB1 in that
                         ' example. If several entries match, the last one wins. If none match, the
                         ' port stays empty.
-                        tempPortB = sensorAndPortArrayItem.Substring(sensorAndPortArrayItem.IndexOf("USB"), sensorAndPortArrayItem.IndexOf("]") - sensorAndPortArrayItem.IndexOf("USB"))
+                        tempPort = sensorAndPortArrayItem.Substring(sensorAndPortArrayItem.IndexOf("USB"), sensorAndPortArrayItem.IndexOf("]") - sensorAndPortArrayItem.IndexOf("USB"))
                     End If
                 Next
-
-                tempPort = tempPortB
 
                 'GET NICKNAME
                 tempReference = value.Substring(value.IndexOf(" ") + 1, value.Length - (value.IndexOf(" ") + 1))
