@@ -2,7 +2,6 @@ Imports System.Data.SqlClient
 Imports System.IO.Ports
 Imports System.Net
 Imports System.Net.Mail
-Imports OneWireAPI.NET
 Imports IBM.Data.DB2
 Partial Public Class Form1
     Inherits Form
@@ -419,8 +418,8 @@ Partial Public Class Form1
     ''' or, for any other REMOTE_DatabaseType value, into DB2.
     ''' </summary>
     Private Sub RecordOnRemoteServer()
-        Dim host As String, rData, channel1, channel2, channel3 As Decimal
-        Dim rHumid, channelH1, channelH2, channelH3 As Decimal
+        Dim host As String, channel1, channel2, channel3 As Decimal
+        Dim channelH1, channelH2, channelH3 As Decimal
         Dim ds, db, uID, pwd, port As String
         Dim avgT, avgH As Decimal
         Dim k As Integer
@@ -461,14 +460,14 @@ Partial Public Class Form1
 
             'send data to MS SQL server
             If My.Settings.REMOTE_DatabaseType = "SQLServer" Then
-                Dim clabel As String = "Data Source=" & ds & ", " & port & ";Initial Catalog=" & db & ";Persist Security Info=True;" & _
+                Dim connectionString As String = "Data Source=" & ds & ", " & port & ";Initial Catalog=" & db & ";Persist Security Info=True;" & _
                 "User ID=" & uID & ";Password=" & pwd & ""
                 ' Only the room 1 columns get values, and they hold the averaged reading, not
                 ' channel 1 alone. The other room columns are written as NULL.
-                Dim slabel As String = "INSERT INTO ROOM_LOG (ROOM_ID, LOGTIME, TEMP, HUMIDITY, SOURCE, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
+                Dim sql As String = "INSERT INTO ROOM_LOG (ROOM_ID, LOGTIME, TEMP, HUMIDITY, SOURCE, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
                     "(@room, @logtime, @temp, @humidity, @source, NULL, NULL, NULL, NULL, NULL, NULL)"
-                Using myConnection As New SqlConnection(clabel)
-                    Dim myCommand As New SqlCommand(slabel, myConnection)
+                Using myConnection As New SqlConnection(connectionString)
+                    Dim myCommand As New SqlCommand(sql, myConnection)
                     myCommand.Parameters.AddWithValue("@room", My.Settings.REMOTE_Room1)
                     ' The time goes in as a date and time value, while the DB2 branch uses a fixed
                     ' timestamp pattern.
@@ -482,14 +481,14 @@ Partial Public Class Form1
                 End Using
             Else
                 'send data to DB2 server
-                Dim clabel As String = "Database=" & db & ";User ID=" & uID & ";Password=" & pwd & ";Server=" & ds & ":" & port & ""
+                Dim connectionString As String = "Database=" & db & ";User ID=" & uID & ";Password=" & pwd & ";Server=" & ds & ":" & port & ""
                 ' The ? markers are filled in the order the parameters are added below: FROM_PC,
                 ' LOGTIME, ROOM_ID1, TEMP1, HUMIDITY1. LOG_ID is worked out in the same statement
                 ' as the current maximum plus 1, so an empty table starts at 1.
-                Dim slabel = "INSERT INTO IXRIVO.MOIST_ROOM (LOG_ID, FROM_PC, LOGTIME, ROOM_ID1, TEMP1, HUMIDITY1, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
+                Dim sql = "INSERT INTO IXRIVO.MOIST_ROOM (LOG_ID, FROM_PC, LOGTIME, ROOM_ID1, TEMP1, HUMIDITY1, ROOM_ID2, TEMP2, HUMIDITY2, ROOM_ID3, TEMP3, HUMIDITY3) VALUES " & _
                     "((SELECT COALESCE (MAX(LOG_ID), 0) + 1 FROM IXRIVO.MOIST_ROOM), ?, ?, ?, ?, ?, 0, NULL, NULL, 0, NULL, NULL)"
-                Using myConnection As New DB2Connection(clabel)
-                    Dim myCommand As New DB2Command(slabel, myConnection)
+                Using myConnection As New DB2Connection(connectionString)
+                    Dim myCommand As New DB2Command(sql, myConnection)
                     myCommand.Parameters.Add(New DB2Parameter("FROM_PC", host))
                     ' This is the DB2 timestamp text form: date parts joined by dashes, time parts by
                     ' dots, microseconds last.
