@@ -10,11 +10,11 @@ Public Class frmChannelSelect
 
         Me.Text = ChannelComingFrom
         ' Save leaves the settings alone unless a list selection changes this value.
-        Me.NewAssignedSensor = Me.PreviousAssignedSensor
+        NewAssignedSensor = PreviousAssignedSensor
 
         ' Index i is used as a list row, so SensorArray must stay in SensorAndPortArray order.
         For i = 0 To My.Settings.SensorArray.Count - 1
-            If My.Settings.SensorArray(i) = Me.PreviousAssignedSensor Then
+            If My.Settings.SensorArray(i) = PreviousAssignedSensor Then
                 AssignedItemIndex = i 'This will write over a duplicate assignment though
             End If
         Next i
@@ -44,7 +44,7 @@ Public Class frmChannelSelect
         Next i
         ListBox1.Items.Add("Not Assigned")
 
-        If Me.PreviousAssignedSensor = "" Then
+        If PreviousAssignedSensor = "" Then
             ListBox1.SelectedItem = "Not Assigned"
         ElseIf AssignedItemIndex = -1 Then
             ' No row is selected, so Save keeps the previous sensor.
@@ -60,57 +60,57 @@ Public Class frmChannelSelect
         Dim sensorID As String
         ' Settings change only when the selection differs; this form never sets SensorChanged back
         ' to False.
-        If Not Me.NewAssignedSensor = Me.PreviousAssignedSensor Then
-            Me.SensorChanged = True
+        If Not NewAssignedSensor = PreviousAssignedSensor Then
+            SensorChanged = True
 
             'Delete the old sensor assignment...
-            If Me.NewAssignedSensor = My.Settings.SensorID1 Then
+            If NewAssignedSensor = My.Settings.SensorID1 Then
                 My.Settings.SensorID1 = ""
                 My.Settings.USB_Port1 = ""
-            ElseIf Me.NewAssignedSensor = My.Settings.SensorID2 Then
+            ElseIf NewAssignedSensor = My.Settings.SensorID2 Then
                 My.Settings.SensorID2 = ""
                 My.Settings.USB_Port2 = ""
-            ElseIf Me.NewAssignedSensor = My.Settings.SensorID3 Then
+            ElseIf NewAssignedSensor = My.Settings.SensorID3 Then
                 My.Settings.SensorID3 = ""
                 My.Settings.USB_Port3 = ""
-            ElseIf Me.NewAssignedSensor = My.Settings.SensorID1BU Then
+            ElseIf NewAssignedSensor = My.Settings.SensorID1BU Then
                 My.Settings.SensorID1BU = ""
                 My.Settings.USB_Port1BU = ""
-            ElseIf Me.NewAssignedSensor = My.Settings.SensorID2BU Then
+            ElseIf NewAssignedSensor = My.Settings.SensorID2BU Then
                 My.Settings.SensorID2BU = ""
                 My.Settings.USB_Port2BU = ""
-            ElseIf Me.NewAssignedSensor = My.Settings.SensorID3BU Then
+            ElseIf NewAssignedSensor = My.Settings.SensorID3BU Then
                 My.Settings.SensorID3BU = ""
                 My.Settings.USB_Port3BU = ""
             End If
 
             'Sets the New Assigned Sensor
-            If Me.NewAssignedSensor = "none" Then
+            If NewAssignedSensor = "none" Then
                 ' The list's "none" marker is stored as an empty string, meaning unassigned.
                 sensorID = ""
             Else
-                sensorID = Me.NewAssignedSensor
+                sensorID = NewAssignedSensor
             End If
 
             ' Must match one of these six texts exactly, or only the clearing above happens.
-            If Me.ChannelComingFrom = "Channel 1" Then
+            If ChannelComingFrom = "Channel 1" Then
                 My.Settings.SensorID1 = sensorID
-                My.Settings.USB_Port1 = Me.NewAssignedUSB
-            ElseIf Me.ChannelComingFrom = "Channel 2" Then
+                My.Settings.USB_Port1 = NewAssignedUSB
+            ElseIf ChannelComingFrom = "Channel 2" Then
                 My.Settings.SensorID2 = sensorID
-                My.Settings.USB_Port2 = Me.NewAssignedUSB
-            ElseIf Me.ChannelComingFrom = "Channel 3" Then
+                My.Settings.USB_Port2 = NewAssignedUSB
+            ElseIf ChannelComingFrom = "Channel 3" Then
                 My.Settings.SensorID3 = sensorID
-                My.Settings.USB_Port3 = Me.NewAssignedUSB
-            ElseIf Me.ChannelComingFrom = "Ch. 1 backup" Then
+                My.Settings.USB_Port3 = NewAssignedUSB
+            ElseIf ChannelComingFrom = "Ch. 1 backup" Then
                 My.Settings.SensorID1BU = sensorID
-                My.Settings.USB_Port1BU = Me.NewAssignedUSB
-            ElseIf Me.ChannelComingFrom = "Ch. 2 backup" Then
+                My.Settings.USB_Port1BU = NewAssignedUSB
+            ElseIf ChannelComingFrom = "Ch. 2 backup" Then
                 My.Settings.SensorID2BU = sensorID
-                My.Settings.USB_Port2BU = Me.NewAssignedUSB
-            ElseIf Me.ChannelComingFrom = "Ch. 3 backup" Then
+                My.Settings.USB_Port2BU = NewAssignedUSB
+            ElseIf ChannelComingFrom = "Ch. 3 backup" Then
                 My.Settings.SensorID3BU = sensorID
-                My.Settings.USB_Port3BU = Me.NewAssignedUSB
+                My.Settings.USB_Port3BU = NewAssignedUSB
             End If
         End If
         Me.Close()
@@ -125,16 +125,16 @@ Public Class frmChannelSelect
         Dim str As String
         Dim IndexLoc, NextIndexLoc As Integer
         If ListBox1.SelectedItem = "Not Assigned" Then
-            Me.NewAssignedSensor = "none"
-            Me.NewAssignedUSB = ""
+            NewAssignedSensor = "none"
+            NewAssignedUSB = ""
         Else
             str = ListBox1.SelectedItem
             ' "S1 [USB2] Channel 1" gives sensor "S1" and port "USB2"; text without those marks
             ' makes Substring throw.
-            Me.NewAssignedSensor = str.Substring(0, str.IndexOf(" "))
+            NewAssignedSensor = str.Substring(0, str.IndexOf(" "))
             IndexLoc = str.IndexOf("USB")
             NextIndexLoc = str.IndexOf("]")
-            Me.NewAssignedUSB = str.Substring(IndexLoc, NextIndexLoc - IndexLoc)
+            NewAssignedUSB = str.Substring(IndexLoc, NextIndexLoc - IndexLoc)
         End If
     End Sub
 End Class
