@@ -642,15 +642,15 @@ Partial Public Class Form1
     Private Sub tLowerHeat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tLowerHeat1.KeyPress
         ' Only digits, a period and Backspace get through, so a minus sign cannot be typed. Text
         ' that is pasted in is not filtered here.
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c)
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tUpperMist_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tUpperMist1.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c)
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tLowerMist_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tLowerMist1.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c)
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back)
     End Sub
 
     '********************************** TEXT BOX LOST FOCUS CHECKING ****************************

@@ -154,9 +154,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tFreq_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tFreq.KeyPress
-        ' Chr(Keys.Back) is the backspace character (8). Digits, backspace and period get through;
-        ' any other key is dropped.
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back) Or e.KeyChar = Chr(46)) ' Chr(46) is period
+        ' Digits, backspace and period get through; any other key is dropped.
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c)
     End Sub
 
     Private Sub tFreq_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tFreq.TextChanged
@@ -173,7 +172,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tUpperCool_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tUpperCool1.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or (e.KeyChar = Chr(Keys.Back)) Or (e.KeyChar = Chr(46)))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tUpperCool_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tUpperCool1.TextChanged
@@ -619,23 +618,23 @@ Partial Public Class Form1
     ''' Only digits and backspace are allowed, so no sign or decimal point can be typed.
     ''' </summary>
     Private Sub tMistON1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tMistON1.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tMistOFF1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tMistOFF1.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tMistON2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tMistON2.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tMistOFF2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tMistOFF2.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back)
     End Sub
 
     Private Sub tMistON3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tMistON3.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(Keys.Back))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or e.KeyChar = ControlChars.Back)
     End Sub
 
 End Class

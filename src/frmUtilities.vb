@@ -151,51 +151,51 @@ Public Class frmUtilities
     ''' still be entered, and pasted text skips this filter.
     ''' </summary>
     Private Sub c1t_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c1t.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c1tb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c1tb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c1h_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c1h.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c1hb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c1hb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c2t_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c2t.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c2tb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c2tb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c2h_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c2h.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c2hb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c2hb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c3t_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c3t.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c3tb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c3tb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c3h_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c3h.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     Private Sub c3hb_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles c3hb.KeyPress
-        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "."c))
+        e.Handled = Not (IsNumeric(e.KeyChar) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Or (e.KeyChar = ControlChars.Back))
     End Sub
 
     ''' <summary>
