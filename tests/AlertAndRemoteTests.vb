@@ -1,4 +1,4 @@
-' Jobs 9 and 10: the e-mail alerts through the SMTP stand-in, and remote logging through the DB2
+' The e-mail alerts through the SMTP stand-in, and remote logging through the DB2
 ' stand-in on PostgreSQL.
 Public Class AlertAndRemoteTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-' Jobs 2 to 8 and 11: the sensor scan, the log file, recording, the relays and the backup sensors.
+' The sensor scan, the log file, recording, the relays and the backup sensors.
 Public Class RecordingTests
     Implements IDisposable
 

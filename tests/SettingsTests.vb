@@ -1,4 +1,4 @@
-' Jobs 12 to 17: the setpoints, frequency, channels, mist modes, ports and sensor assignments,
+' The setpoints, frequency, channels, mist modes, ports and sensor assignments,
 ' kept in the settings for the next start.
 Public Class SettingsTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-' Jobs 1 and 24: the program started as its users start it, and left through File > Exit.
+' The program started as its users start it, and left through File > Exit.
 Public Class StartTests
     <Fact>
     Public Sub StartShowsSavedSettingsScanAndPortsAndResumesRecording()

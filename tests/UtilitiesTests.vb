@@ -1,4 +1,4 @@
-' Jobs 18 to 23: Tools > Utilities, View Settings, Help and About.
+' Tools > Utilities, View Settings, Help and About.
 Public Class UtilitiesTests
     Implements IDisposable
 
