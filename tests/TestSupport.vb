@@ -30,6 +30,9 @@ Friend Module TestSupport
     Friend Sub FreshSettings()
         Environment.SetEnvironmentVariable("ONEWIRE_BUS", BusFile)
         SetBus("USB1 " & SensorA & " 20.0 60", "USB1 " & SensorB & " 21.0 62", "USB2 " & SensorC & " 22.0 64", "USB2 " & OtherDevice & " 0 0")
+        ' Under Mono, Reset puts back the defaults only of the values that the settings provider has
+        ' loaded, and the first read of a setting loads them; before it, what an earlier run stored stays.
+        Dim loaded As Object = Settings("RecordingActive")
         Settings.Reset()
         Settings.SensorID1 = SensorA
         Settings.SerialPort1 = "/dev/ttyUSB7"
